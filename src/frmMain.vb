@@ -8,14 +8,14 @@ Public Class frmMain
     ''' This runs only when focus leaves the box, so totals do not change while the user is typing.
     ''' </summary>
     Private Sub txtPennies_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPennies.LostFocus
-        If txtPennies.Text <> "" Then
+        If IsNumeric(txtPennies.Text) Then
             ' The text is converted to a number before multiplying, so seven pennies show 0.07.
-            ' Text that cannot be read as a number throws InvalidCastException here.
+            ' Only text that reads as a number comes here.
             txtPenniesTotal.Text = txtPennies.Text * 0.01
             txtCoinCount.Text = txtCoinCount.Text + txtPennies.Text
-        ElseIf txtPennies.Text = "" Then
-            ' An emptied box is set back to "0" so its line and both totals read as zero. Setting
-            ' Text from code does not raise LostFocus again.
+        Else
+            ' An emptied box, or one whose text is not a number, is set back to "0" so its line and
+            ' both totals read as zero. Setting Text from code does not raise LostFocus again.
             txtPenniesTotal.Text = "0"
             txtPennies.Text = "0"
         End If
@@ -24,111 +24,111 @@ Public Class frmMain
         UpdateCount()
     End Sub
     Private Sub txtNickels_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNickels.LostFocus
-        If txtNickels.Text <> "" Then
+        If IsNumeric(txtNickels.Text) Then
             txtNickelsTotal.Text = txtNickels.Text * 0.05
             txtCoinCount.Text = txtCoinCount.Text + txtNickels.Text
-        ElseIf txtNickels.Text = "" Then
+        Else
             txtNickelsTotal.Text = "0"
             txtNickels.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtDimes_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDimes.LostFocus
-        If txtDimes.Text <> "" Then
+        If IsNumeric(txtDimes.Text) Then
             txtDimesTotal.Text = txtDimes.Text * 0.1
             txtCoinCount.Text = txtCoinCount.Text + txtDimes.Text
-        ElseIf txtDimes.Text = "" Then
+        Else
             txtDimesTotal.Text = "0"
             txtDimes.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtQuarters_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtQuarters.LostFocus
-        If txtQuarters.Text <> "" Then
+        If IsNumeric(txtQuarters.Text) Then
             txtQuartersTotal.Text = txtQuarters.Text * 0.25
             txtCoinCount.Text = txtCoinCount.Text + txtQuarters.Text
-        ElseIf txtQuarters.Text = "" Then
+        Else
             txtQuartersTotal.Text = "0"
             txtQuarters.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtHalf_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHalf.LostFocus
-        If txtHalf.Text <> "" Then
+        If IsNumeric(txtHalf.Text) Then
             txtHalfDollarTotal.Text = txtHalf.Text * 0.5
             txtCoinCount.Text = txtCoinCount.Text + txtHalf.Text
-        ElseIf txtHalf.Text = "" Then
+        Else
             txtHalfDollarTotal.Text = "0"
             txtHalf.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtDollars_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDollars.LostFocus
-        If txtDollars.Text <> "" Then
+        If IsNumeric(txtDollars.Text) Then
             ' Multiplying by 1 still converts the text to a number, so "007" shows as 7.
             txtDollarTotal.Text = txtDollars.Text * 1
             txtCoinCount.Text = txtCoinCount.Text + txtDollars.Text
-        ElseIf txtDollars.Text = "" Then
+        Else
             txtDollarTotal.Text = "0"
             txtDollars.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtTwo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTwo.LostFocus
-        If txtTwo.Text <> "" Then
+        If IsNumeric(txtTwo.Text) Then
             txtTwoTotal.Text = txtTwo.Text * 2
             txtCoinCount.Text = txtCoinCount.Text + txtTwo.Text
-        ElseIf txtTwo.Text = "" Then
+        Else
             txtTwoTotal.Text = "0"
             txtTwo.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtFive_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFive.LostFocus
-        If txtFive.Text <> "" Then
+        If IsNumeric(txtFive.Text) Then
             txtFiveTotal.Text = txtFive.Text * 5
             txtCoinCount.Text = txtCoinCount.Text + txtFive.Text
-        ElseIf txtFive.Text = "" Then
+        Else
             txtFive.Text = "0"
             txtFiveTotal.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtTen_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTen.LostFocus
-        If txtTen.Text <> "" Then
+        If IsNumeric(txtTen.Text) Then
             txtTenTotal.Text = txtTen.Text * 10
             txtCoinCount.Text = txtCoinCount.Text + txtTen.Text
-        ElseIf txtTen.Text = "" Then
+        Else
             txtTen.Text = "0"
             txtTenTotal.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtTwenty_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTwenty.LostFocus
-        If txtTwenty.Text <> "" Then
+        If IsNumeric(txtTwenty.Text) Then
             txtTwentyTotal.Text = txtTwenty.Text * 20
             txtCoinCount.Text = txtCoinCount.Text + txtTwenty.Text
-        ElseIf txtTwenty.Text = "" Then
+        Else
             txtTwenty.Text = "0"
             txtTwentyTotal.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txtFifty_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFifty.LostFocus
-        If txtFifty.Text <> "" Then
+        If IsNumeric(txtFifty.Text) Then
             txtFiftyTotal.Text = txtFifty.Text * 50
             txtCoinCount.Text = txtCoinCount.Text + txtFifty.Text
-        ElseIf txtFifty.Text = "" Then
+        Else
             txtFifty.Text = "0"
             txtFiftyTotal.Text = "0"
         End If
         UpdateCount()
     End Sub
     Private Sub txthundred_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txthundred.LostFocus
-        If txthundred.Text <> "" Then
+        If IsNumeric(txthundred.Text) Then
             txtHundredTotal.Text = txthundred.Text * 100
             txtCoinCount.Text = txtCoinCount.Text + txthundred.Text
-        ElseIf txthundred.Text = "" Then
+        Else
             txthundred.Text = "0"
             txtHundredTotal.Text = "0"
         End If
@@ -175,13 +175,21 @@ Public Class frmMain
         UpdateTotal()
     End Sub
     ''' <summary>
-    ''' This reads all twelve line totals, so every line total must be a number Val can read, or it
-    ''' adds nothing.
+    ''' This reads all twelve line totals, so every line total must be empty or a number that
+    ''' LineAmount can read.
     ''' </summary>
     Sub UpdateTotal()
         'Change number of the total cash in hand
-        txtGrandTotal.Text = "$" & Val(txtPenniesTotal.Text) + Val(txtNickelsTotal.Text) + Val(txtDimesTotal.Text) + Val(txtQuartersTotal.Text) + Val(txtHalfDollarTotal.Text) + Val(txtDollarTotal.Text) + Val(txtTwoTotal.Text) + Val(txtFiveTotal.Text) + Val(txtTenTotal.Text) + Val(txtTwentyTotal.Text) + Val(txtFiftyTotal.Text) + Val(txtHundredTotal.Text)
+        txtGrandTotal.Text = "$" & LineAmount(txtPenniesTotal.Text) + LineAmount(txtNickelsTotal.Text) + LineAmount(txtDimesTotal.Text) + LineAmount(txtQuartersTotal.Text) + LineAmount(txtHalfDollarTotal.Text) + LineAmount(txtDollarTotal.Text) + LineAmount(txtTwoTotal.Text) + LineAmount(txtFiveTotal.Text) + LineAmount(txtTenTotal.Text) + LineAmount(txtTwentyTotal.Text) + LineAmount(txtFiftyTotal.Text) + LineAmount(txtHundredTotal.Text)
     End Sub
+    ''' <summary>
+    ''' Reads a line total in the current culture, the form in which the LostFocus handlers write
+    ''' it. A line total that is still empty while the form is being built reads as 0.
+    ''' </summary>
+    Function LineAmount(ByVal total As String) As Double
+        If total = "" Then Return 0
+        Return CDbl(total)
+    End Function
     ''' <summary>
     ''' Val reads the leading digits and returns 0 for an empty box, so "12abc" counts as 12. It
     ''' also accepts decimals, so 1.5 counts as 1.5 pieces.

@@ -48,6 +48,9 @@ Public Class CoinCounterTests
         Enter("txtTwenty", "3")
         Assert.Equal("0.07", Shown("txtPenniesTotal"))
         Assert.Equal("60", Shown("txtTwentyTotal"))
+        Enter("txtDimes", "a")
+        Assert.Equal("0", Shown("txtDimes"))
+        Assert.Equal("0", Shown("txtDimesTotal"))
     End Sub
 
     <Fact>
