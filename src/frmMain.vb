@@ -191,7 +191,7 @@ Public Class frmMain
         Return CDbl(total)
     End Function
     ''' <summary>
-    ''' Val reads the leading digits and returns 0 for an empty box, so "12abc" counts as 12. It
+    ''' Val reads the leading digits and returns 0 for an empty box, so "1,000" counts as 1. It
     ''' also accepts decimals, so 1.5 counts as 1.5 pieces.
     ''' </summary>
     Sub UpdateCount()
